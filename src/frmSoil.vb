@@ -1,0 +1,22 @@
+Public Class frmSoil
+
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Fills the "data" table the grid shows; ClearBeforeFill makes a refill replace rows.
+        Me.DataTableAdapter.Fill(Me.DbSoilsDataSet.data)
+
+    End Sub
+
+    Private Sub CloseToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CloseToolStripMenuItem.Click
+
+        Me.Close()
+
+    End Sub
+
+    Private Sub AboutToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AboutToolStripMenuItem.Click
+
+        Dim About01 As New About()
+        ' Modeless, so each click opens another About window.
+        About01.Show()
+
+    End Sub
+End Class
