@@ -839,3 +839,46 @@ Public Class dbSoilsDataSet
         End Property
     End Class
 End Class
+
+Namespace dbSoilsDataSetTableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''SQLite (Mono.Data.Sqlite) stands in for the Access database engine.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class dataTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private _clearBeforeFill As Boolean
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.ClearBeforeFill = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
+        Public Overridable Overloads Function Fill(ByVal dataTable As dbSoilsDataSet.dataDataTable) As Integer
+            Using connection As New Global.Mono.Data.Sqlite.SqliteConnection(Global.vbSoil02.My.MySettings.Default.dbSoilsConnectionString)
+                Dim command As New Global.Mono.Data.Sqlite.SqliteCommand("SELECT ID, [Soil Type], [Friction angle (deg)], [Limit stress (N/mm2)], [Density (kN/m3)], [Winkler (kN/m3)], Note FROM data", connection)
+                If (Me.ClearBeforeFill = true) Then
+                    dataTable.Clear
+                End If
+                Return New Global.Mono.Data.Sqlite.SqliteDataAdapter(command).Fill(dataTable)
+            End Using
+        End Function
+    End Class
+End Namespace

@@ -97,11 +97,11 @@ Partial Class frmSoil
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.DataGridView1.AutoGenerateColumns = False
-        Me.DataGridView1.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.DataGridView1.BackgroundColor = System.Drawing.Color.White
         Me.DataGridView1.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.SoilTypeDataGridViewTextBoxColumn, Me.FrictionAngledegDataGridViewTextBoxColumn, Me.LimitStressNmm2DataGridViewTextBoxColumn, Me.DensitykNm3DataGridViewTextBoxColumn, Me.WinklerkNm3DataGridViewTextBoxColumn})
+        Me.DataGridView1.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.DataGridView1.DataSource = Me.DataBindingSource
         Me.DataGridView1.Location = New System.Drawing.Point(1, 24)
         Me.DataGridView1.Name = "DataGridView1"
@@ -144,8 +144,8 @@ Partial Class frmSoil
         '
         'DataBindingSource
         '
-        Me.DataBindingSource.DataMember = "data"
         Me.DataBindingSource.DataSource = Me.BindingSource1
+        Me.DataBindingSource.DataMember = "data"
         '
         'DataTableAdapter
         '
