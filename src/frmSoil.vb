@@ -1,6 +1,6 @@
 Public Class frmSoil
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmSoil_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Fills the "data" table the grid shows; ClearBeforeFill makes a refill replace rows.
         Me.DataGridView1.DataSource = Nothing
         Me.DataTableAdapter.Fill(Me.DbSoilsDataSet.data)
