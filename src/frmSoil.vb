@@ -16,9 +16,9 @@ Public Class frmSoil
 
     Private Sub AboutToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AboutToolStripMenuItem.Click
 
-        Dim About01 As New About()
+        Dim AboutWindow As New About()
         ' Modeless, so each click opens another About window.
-        About01.Show()
+        AboutWindow.Show()
 
     End Sub
 End Class
